@@ -1,0 +1,28 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Threading
+Imports System.Web
+Imports Xunit
+
+Public Class WebForm1Tests
+
+    ' Runs the real page as the host does and returns what it wrote.
+    Private Shared Function RenderPage() As String
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Dim Writer As New StringWriter
+        Dim Response As New HttpResponse(Writer)
+        Dim Context As New HttpContext(New HttpRequest("WebForm1.aspx", "http://localhost/WebForm1.aspx", ""), Response)
+        Dim Page As New WebForm1
+        Page.ProcessRequest(Context)
+        Response.Flush()
+        Return Writer.ToString()
+    End Function
+
+    <Fact>
+    Public Sub PageReportsTheSphereAndItsShapeInfo()
+        Dim Html = RenderPage()
+        Assert.Contains("Sphere top: 0<br>Sphere left: 10<br>Sphere front: 15<br>Sphere volume: 4188.79<br>Sphere surface area: 1256.637<br>", Html)
+        Assert.Contains("Shape top: 0<br>Shape left: 10<br>Shape surface area: 1256.637<br>Shape perimeter: 62.83185<br>", Html)
+    End Sub
+
+End Class
