@@ -28,7 +28,7 @@ Public Class Circle
     End Property
 
     Public Overrides Function Area() As Single
-        Return 2 * Math.PI * Math.Pow(sRadius, 2)
+        Return Math.PI * Math.Pow(sRadius, 2)
     End Function
 
     Public Overrides Function Perimeter() As Single
