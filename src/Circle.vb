@@ -8,22 +8,22 @@ Public Class Circle
 
     Public Overrides Property Top() As Single
         Get
-            Return sxCenter - sRadius
+            Return syCenter - sRadius
         End Get
         Set(ByVal Value As Single)
             ' The setter stores the center, not the edge, so a later Radius change keeps the
             ' center and moves the edge.
-            sxCenter = Value + sRadius
+            syCenter = Value + sRadius
         End Set
 
     End Property
 
     Public Overrides Property Left() As Single
         Get
-            Return syCenter - sRadius
+            Return sxCenter - sRadius
         End Get
         Set(ByVal Value As Single)
-            syCenter = Value + sRadius
+            sxCenter = Value + sRadius
         End Set
     End Property
 

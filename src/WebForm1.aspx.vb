@@ -14,7 +14,7 @@ Public Class WebForm1
         Dim Sp As New Sphere
         Sp.Radius = 10
         Sp.Center(10, 20, 25)
-        ' Center 10, 20, 25 minus radius 10 gives top 0, left 10, front 15.
+        ' Center 10, 20, 25 minus radius 10 gives top 10, left 0, front 15.
         Response.Write("Sphere top: " & Sp.Top & "<br>")
         Response.Write("Sphere left: " & Sp.Left & "<br>")
         Response.Write("Sphere front: " & Sp.Front & "<br>")

@@ -15,8 +15,8 @@ Public Class CircleTests
         Dim C As New Circle
         C.Radius = 2
         C.Center(10, 5)
-        Assert.Equal(8.0F, C.Top)
-        Assert.Equal(3.0F, C.Left)
+        Assert.Equal(3.0F, C.Top)
+        Assert.Equal(8.0F, C.Left)
     End Sub
 
     <Fact>
@@ -50,7 +50,7 @@ Public Class SphereTests
         Assert.Equal(15.0F, Sp.Front)
         Sp.Center(1, 2)
         Assert.Equal(15.0F, Sp.Front)
-        Assert.Equal(-9.0F, Sp.Top)
+        Assert.Equal(-8.0F, Sp.Top)
     End Sub
 
 End Class

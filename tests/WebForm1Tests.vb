@@ -22,9 +22,9 @@ Public Class WebForm1Tests
     Public Sub PageReportsTheCircleTheSphereAndTheirShapeInfo()
         Dim Html = RenderPage()
         Assert.Contains("Circle area: 12.56637<br>Circle circumference: 12.56637<br>", Html)
-        Assert.Contains("Sphere top: 0<br>Sphere left: 10<br>Sphere front: 15<br>Sphere volume: 4188.79<br>Sphere surface area: 1256.637<br>", Html)
-        Assert.Contains("Shape top: 0<br>Shape left: 10<br>Shape surface area: 1256.637<br>Shape perimeter: 62.83185<br>", Html)
-        Assert.Contains("Shape top: 8<br>Shape left: 0<br>Shape surface area: 12.56637<br>Shape perimeter: 12.56637<br>", Html)
+        Assert.Contains("Sphere top: 10<br>Sphere left: 0<br>Sphere front: 15<br>Sphere volume: 4188.79<br>Sphere surface area: 1256.637<br>", Html)
+        Assert.Contains("Shape top: 10<br>Shape left: 0<br>Shape surface area: 1256.637<br>Shape perimeter: 62.83185<br>", Html)
+        Assert.Contains("Shape top: 0<br>Shape left: 8<br>Shape surface area: 12.56637<br>Shape perimeter: 12.56637<br>", Html)
     End Sub
 
 End Class
