@@ -1,7 +1,7 @@
 Public Class Sphere
     Inherits Circle
 
-    Private sCenter As Single
+    Private szCenter As Single
 
     Public Overrides Function Area() As Single
         Return 4 * Math.PI * Math.Pow(Radius, 2)
@@ -12,7 +12,7 @@ Public Class Sphere
     ''' </summary>
     Public Overloads Sub Center(ByVal X As Single, ByVal Y As Single, ByVal Z As Single)
         MyBase.Center(X, Y)
-        sCenter = Z
+        szCenter = Z
     End Sub
 
     Public Function Volume() As Single
@@ -20,12 +20,12 @@ Public Class Sphere
         Return 4 / 3 * Math.PI * Math.Pow(Radius, 3)
     End Function
 
-    Public Property [Front]() As Single
+    Public Property Front() As Single
         Get
-            Return sCenter - Radius
+            Return szCenter - Radius
         End Get
         Set(ByVal Value As Single)
-            sCenter = Value + Radius
+            szCenter = Value + Radius
         End Set
     End Property
 End Class
